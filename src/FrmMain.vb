@@ -1,7 +1,6 @@
 Public Class FrmMain
     Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
-        ' CDate parses with current culture; month-first locales throw here.
-        Dim myDatumOd As Date = CDate("26/04/1980 08:55:00")
+        Dim myDatumOd As Date = #4/26/1980 8:55:00 AM#
         Dim txtDatumDo As String = ""
         txtDatumDo = txtDatumDo & DateDiff(DateInterval.Day, myDatumOd, Now())
         LblBrDan.Text = txtDatumDo.ToString
